@@ -145,7 +145,7 @@ gry:
                 If Bytes(i) < &H80 Then
                     i = i + 1
                     AscN = AscN + 1
-                ElseIf (Bytes(i) And &HE0) = &HC0 And (Bytes(i + 1) _
+                ElseIf i + 1 < Length AndAlso (Bytes(i) And &HE0) = &HC0 AndAlso (Bytes(i + 1) _
               And &HC0) = &H80 Then
                     i = i + 2
                 ElseIf i + 2 < Length Then

@@ -40,6 +40,35 @@ End Class
 Public Class Module1Tests
     Private Shared ReadOnly Closed As String = "http://127.0.0.1:" & OneRequestServer.FreePort() & "/"
 
+    <Fact>
+    Public Sub GetdomainGivesTheSiteRoot()
+        Assert.Equal("http://www.a.com/", getdomain("www.a.com"))
+        Assert.Equal("https://www.a.com/", getdomain("https://www.a.com/x/y.html?z=1"))
+        Assert.Equal("", getdomain(""))
+    End Sub
+
+    <Fact>
+    Public Sub SenddataPostsTheFormWithItsReferer()
+        Using server As New OneRequestServer(Encoding.UTF8.GetBytes("已收到"))
+            Assert.Equal("已收到", senddata("a=1&b=%E4%B8%AD", server.Url, "http://ref.test/"))
+            server.WaitServed()
+            Assert.Equal("POST", server.Request.HttpMethod)
+            Assert.Equal("a=1&b=%E4%B8%AD", server.Body)
+            Assert.Equal("application/x-www-form-urlencoded", server.Request.ContentType)
+            Assert.Equal("http://ref.test/", server.Request.Headers("Referer"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CheckfanhuiGetsThePageAsGooglebot()
+        Using server As New OneRequestServer(Encoding.UTF8.GetBytes("<p>网页</p>"))
+            Assert.Equal("<p>网页</p>", checkfanhui(server.Url))
+            server.WaitServed()
+            Assert.Contains("Googlebot/2.1", server.Request.UserAgent)
+        End Using
+        Assert.Equal("", checkfanhui(Closed))
+    End Sub
+
     <Theory>
     <InlineData("UTF-8")>
     <InlineData("GB2312")>
@@ -55,5 +84,29 @@ Public Class Module1Tests
     <Fact>
     Public Sub GethtmlGivesEmptyWhenNothingListens()
         Assert.Equal("", gethtml(Closed))
+    End Sub
+
+    <Fact>
+    Public Sub GetemailListsEachAddressOnItsOwnLine()
+        Assert.Equal("a.b@x.com" & vbCrLf & "c-d@y.org.cn" & vbCrLf,
+                     getemail("联系 a.b@x.com 或 c-d@y.org.cn。"))
+        Assert.Equal("", getemail("没有邮箱 @ here"))
+    End Sub
+
+    <Fact>
+    Public Sub GetsuijistrGivesDigitsOneToEight()
+        Dim s As String = getsuijistr(200)
+        Assert.Equal(200, s.Length)
+        Assert.Matches("^[1-8]+$", s)
+    End Sub
+
+    <Fact>
+    Public Sub IsUTF8TellsUtf8FromAsciiAndGb2312()
+        Assert.True(IsUTF8(New Byte() {&HEF, &HBB, &HBF, &H61}))
+        Assert.False(IsUTF8(Encoding.ASCII.GetBytes("plain text")))
+        Assert.True(IsUTF8(Encoding.UTF8.GetBytes("abc中文")))
+        Assert.False(IsUTF8(Encoding.GetEncoding("GB2312").GetBytes("abc中文")))
+        Assert.False(IsUTF8(New Byte() {&HE4, &HB8}))
+        Assert.False(IsUTF8(New Byte() {&H61, &H62, &HC3}))
     End Sub
 End Class
