@@ -111,6 +111,7 @@ gry:
 gry:
         If Err.Number <> 0 Then
             checkfanhui = ""
+            If response IsNot Nothing Then response.Close()
         End If
     End Function
 
@@ -205,7 +206,7 @@ gry:
         Dim XMLHTTP, bxlstr, st, ent
         XMLHTTP = CreateObject("Msxml2.ServerXMLHTTP")
         XMLHTTP.Open("GET", url, False)
-        XMLHTTP.setRequestHeader("UserAgent", "Mozilla/5.0 (compatible; MSIE 9.0; Windows NT 6.1; WOW64; Trident/5.0)")
+        XMLHTTP.setRequestHeader("User-Agent", "Mozilla/5.0 (compatible; MSIE 9.0; Windows NT 6.1; WOW64; Trident/5.0)")
         XMLHTTP.send()
         st = Now()
         ' Waits at most about 5 seconds, pumping messages so the form stays responsive; on timeout

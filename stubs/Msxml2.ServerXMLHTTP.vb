@@ -17,8 +17,13 @@ Namespace Msxml2
             _ReadyState = 1
         End Sub
 
+        ' HttpWebRequest takes User-Agent only through its property.
         Public Sub setRequestHeader(name As String, value As String)
-            request.Headers.Add(name, value)
+            If name = "User-Agent" Then
+                request.UserAgent = value
+            Else
+                request.Headers.Add(name, value)
+            End If
         End Sub
 
         ' A reply with an error status still gives its body, as the component does; a request
@@ -31,8 +36,9 @@ Namespace Msxml2
                 response = ex.Response
             End Try
             Dim body As New MemoryStream()
-            response.GetResponseStream().CopyTo(body)
-            response.Close()
+            Using response
+                response.GetResponseStream().CopyTo(body)
+            End Using
             _responseBody = body.ToArray()
             _ReadyState = 4
         End Sub
