@@ -82,9 +82,8 @@ gry:
 
     Public Function checkfanhui(ByVal url)
         On Error GoTo gry
-        Dim str As String = url
         GC.Collect()
-        Dim request As HttpWebRequest = WebRequest.Create(New Uri(str)) '服务器地址
+        Dim request As HttpWebRequest = WebRequest.Create(New Uri(url)) '服务器地址
         request.ServicePoint.Expect100Continue = False
         request.AllowWriteStreamBuffering = False
         request.ServicePoint.ConnectionLeaseTimeout = 3000
@@ -203,7 +202,7 @@ gry:
     ''' <returns>返回Html源码</returns>
     Public Function gethtml(ByVal url As String)
         On Error GoTo gty
-        Dim XMLHTTP, bxlstr, st, ent
+        Dim XMLHTTP, st, ent
         XMLHTTP = CreateObject("Msxml2.ServerXMLHTTP")
         XMLHTTP.Open("GET", url, False)
         XMLHTTP.setRequestHeader("User-Agent", "Mozilla/5.0 (compatible; MSIE 9.0; Windows NT 6.1; WOW64; Trident/5.0)")
@@ -219,8 +218,7 @@ gry:
                 System.Windows.Forms.Application.DoEvents()
             End If
         End While
-        bxlstr = BytesToBstr(XMLHTTP.responseBody)
-        gethtml = bxlstr
+        gethtml = BytesToBstr(XMLHTTP.responseBody)
 gty:
         If Err.Number <> 0 Then
             gethtml = ""
@@ -233,12 +231,12 @@ gty:
     ''' <param name="str">文本中获取邮箱</param>
     ''' <returns>返回邮箱</returns>
     Public Function getemail(ByVal str)
-        Dim i As MatchCollection
+        Dim matches As MatchCollection
         Dim rs As Match
         Dim x As String = ""
         Dim reg As New Regex("\w+([-+.]\w+)*@\w+([-.]\w+)*\.\w+([-.]\w+)*")
-        i = reg.Matches(str)
-        For Each rs In i
+        matches = reg.Matches(str)
+        For Each rs In matches
             ' Each match ends with CRLF; no match gives an empty string.
             x = x & rs.Groups(0).Value & vbCrLf
         Next
